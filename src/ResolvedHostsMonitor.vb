@@ -25,6 +25,7 @@ Public Class ResolvedHostsMonitor
 
     Private Sub StatusGrid_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles StatusGrid.CellContentClick
 
+        If StatusGrid.CurrentCell Is Nothing Then Exit Sub
         Dim clickIndex = StatusGrid.CurrentCell.RowIndex
         StatusGrid.Rows(clickIndex).Selected = True
 
@@ -32,6 +33,7 @@ Public Class ResolvedHostsMonitor
 
     Private Sub StatusGrid_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles StatusGrid.CellClick
 
+        If StatusGrid.CurrentCell Is Nothing Then Exit Sub
         Dim clickIndex = StatusGrid.CurrentCell.RowIndex
         StatusGrid.Rows(clickIndex).Selected = True
 

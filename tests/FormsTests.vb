@@ -39,6 +39,14 @@ Public Class FormsTests
         main.ValreViaHostName = "unchanged"
         monitor.SetPriorityHost.PerformClick()
         Assert.Equal("unchanged", main.ValreViaHostName)
+
+        ' A column header clicked while the grid has no current cell selects nothing. Mono's grid raises no
+        ' cell click for a header, so the handlers get the event that Windows raises for it.
+        For Each handler In {"StatusGrid_CellClick", "StatusGrid_CellContentClick"}
+            GetType(ResolvedHostsMonitor).GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
+                Invoke(monitor, {monitor.StatusGrid, New DataGridViewCellEventArgs(0, -1)})
+        Next
+        Assert.Equal(0, monitor.StatusGrid.SelectedRows.Count)
     End Sub
 
     <Fact>
